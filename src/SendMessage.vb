@@ -1,0 +1,44 @@
+Module SendMessage
+
+    Public Const WM_USER As Integer = &H400
+    Public Const WM_APP As Integer = &H8000
+    ''' <summary>
+    ''' Private messages start at WM_APP; WM_RESTART is WM_APP + &amp;H190 and WM_SETUPEND the next
+    ''' value, and the receiver must use the same numbers.
+    ''' </summary>
+    Public Const WM_RESTART As Integer = &H8190
+    Public Const WM_SETUPEND As Integer = &H8191
+
+    Public Declare Function FindWindow Lib "user32.dll" Alias "FindWindowA" _
+        (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+    Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" _
+        (ByVal hWnd As Integer, ByVal MSG As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    Public Declare Function PostMessage Lib "user32.dll" Alias "PostMessageA" _
+        (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, _
+        ByVal lParam As IntPtr) As IntPtr
+
+    ''' <summary>
+    ''' ウィンドウへメッセージをポストする
+    ''' </summary>
+    ''' <param name="lpszWinName">ウィンドウ名</param>
+    ''' <param name="Msg">UINT Msg </param>
+    ''' <param name="wParam">メッセージについての情報１</param>
+    ''' <param name="lParam">メッセージについての情報２</param>
+    Public Sub SendMsg(ByVal lpszWinName As String, _
+                  ByVal Msg As Integer, _
+                  ByVal wParam As Integer, _
+                  ByVal lParam As Integer)
+
+        Dim iHWND As Integer
+
+        ' Msg <> Nothing compares with zero, so message zero is never posted.
+        If Not IsDBNull(lpszWinName) And Msg <> Nothing Then
+            ' Nothing as class name matches by window title only.
+            iHWND = FindWindow(Nothing, lpszWinName)
+            If Not (IsDBNull(iHWND)) Then
+                Call PostMessage(iHWND, Msg, wParam, lParam)
+            End If
+        End If
+    End Sub
+
+End Module
