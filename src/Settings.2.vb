@@ -368,4 +368,45 @@ Partial Public Class Settings
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sizes the two index arrays, reads the settings file and fills the form.
+    ''' </summary>
+    Private Sub Settings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ReDim SavedLineFuncIndex(LINE_COUNT - 1)
+        ReDim UsbIndexSelected(USB_MAX)
+        LoadConfig()
+        CreateList()
+        SetValues()
+    End Sub
+
+    ''' <summary>
+    ''' Reads Util.Env from Util.CONFIG_FILE. A missing or unreadable file gives ClearConfig's
+    ''' defaults.
+    ''' </summary>
+    Private Sub LoadConfig()
+        Try
+            Using stream As New IO.FileStream(Util.CONFIG_FILE, IO.FileMode.Open, IO.FileAccess.Read)
+                Util.Env = CType(New XmlSerializer(GetType(EnvConfig)).Deserialize(stream), EnvConfig)
+            End Using
+        Catch ex As Exception
+            Util.Env = New EnvConfig
+            Util.Env.ClearConfig()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes Util.Env to Util.CONFIG_FILE with the serializer that LoadConfig reads it with.
+    ''' Returns False when the file could not be written.
+    ''' </summary>
+    Private Function SaveConfig() As Boolean
+        Try
+            Using stream As New IO.FileStream(Util.CONFIG_FILE, IO.FileMode.Create, IO.FileAccess.Write)
+                Call New XmlSerializer(GetType(EnvConfig)).Serialize(stream, Util.Env)
+            End Using
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
 End Class

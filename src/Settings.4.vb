@@ -138,6 +138,137 @@ Partial Public Class Settings
     End Sub
 
     ''' <summary>
+    ''' Lists the names of the output and input sound devices in device id order. A device whose
+    ''' capabilities can't be read is left out; the counts are the numbers of devices.
+    ''' </summary>
+    Private Sub GetAudioDevice(ByRef ispk() As String, ByRef imic() As String, ByRef speaker_max As Integer, ByRef mic_max As Integer)
+        Dim outCaps As New WAVEOUTCAPS
+        Dim inCaps As New WAVEINCAPS
+        Dim names As New List(Of String)
+
+        speaker_max = waveOutGetNumDevs()
+        For id As Integer = 0 To speaker_max - 1
+            If waveOutGetDevCaps(id, outCaps, Marshal.SizeOf(outCaps)) = 0 Then
+                names.Add(outCaps.szPname)
+            End If
+        Next
+        ispk = names.ToArray()
+
+        names.Clear()
+        mic_max = waveInGetNumDevs()
+        For id As Integer = 0 To mic_max - 1
+            If waveInGetDevCaps(id, inCaps, Marshal.SizeOf(inCaps)) = 0 Then
+                names.Add(inCaps.szPname)
+            End If
+        Next
+        imic = names.ToArray()
+    End Sub
+
+    ''' <summary>
+    ''' Keeps what the account boxes hold for the account shown before and shows the chosen one.
+    ''' </summary>
+    Private Sub AccountComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+        Try
+            If SavedAccountComboBoxIndex = AccountComboBox.SelectedIndex Then
+                Exit Sub
+            End If
+
+            StoreAccount(SavedAccountComboBoxIndex)
+            SavedAccountComboBoxIndex = AccountComboBox.SelectedIndex
+            ShowAccount(SavedAccountComboBoxIndex)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the account boxes into the fields of account 0 (ConfigVoIP and ConfigSip) or of
+    ''' the second account (ConfigSub).
+    ''' </summary>
+    Private Sub StoreAccount(ByVal index As Integer)
+        Dim isdefault As String = "0"
+        If IPAddressManualRadioButton.Checked Then
+            isdefault = "1"
+        ElseIf DomainManualRadioButton.Checked Then
+            isdefault = "2"
+        End If
+
+        If index = 0 Then
+            Util.Env.ConfigVoIP.tennantcode = TennantCodeTextBox.Text
+            Util.Env.ConfigVoIP.username = UserNameTextBox.Text
+            Util.Env.ConfigSip.phonenumber = PhoneNumberTextBox.Text
+            Util.Env.ConfigSip.authID = AuthIDTextBox.Text
+            Util.Env.ConfigSip.password = PasswordTextBox.Text
+            Util.Env.ConfigSip.regexpire = RegisterExpiresTextBox.Text
+            Util.Env.ConfigSip.parknumber = ParkedCallsTextBox.Text
+            Util.Env.ConfigSip.voicemailnumber = VoiceMailTextBox.Text
+            Util.Env.ConfigSip.sipproxyport = ServerPortTextBox.Text
+            Util.Env.ConfigSip.connection_isdefault = isdefault
+            Util.Env.ConfigSip.connection_domain = DomainBox.Text
+            Util.Env.ConfigSip.connection_ipaddr = CStr(Util.IPToLong(ServerIpAddrBox.Text))
+        Else
+            Util.Env.ConfigSub.sub_tennantcode = TennantCodeTextBox.Text
+            Util.Env.ConfigSub.sub_username = UserNameTextBox.Text
+            Util.Env.ConfigSub.sub_phonenumber = PhoneNumberTextBox.Text
+            Util.Env.ConfigSub.sub_authid = AuthIDTextBox.Text
+            Util.Env.ConfigSub.sub_password = PasswordTextBox.Text
+            Util.Env.ConfigSub.sub_regexpire = RegisterExpiresTextBox.Text
+            Util.Env.ConfigSub.sub_parknumber = ParkedCallsTextBox.Text
+            Util.Env.ConfigSub.sub_voicemailnumber = VoiceMailTextBox.Text
+            Util.Env.ConfigSub.sub_sipproxyport = ServerPortTextBox.Text
+            Util.Env.ConfigSub.sub_connection_isdefault = isdefault
+            Util.Env.ConfigSub.sub_connection_domain = DomainBox.Text
+            Util.Env.ConfigSub.sub_connection_ipaddr = CStr(Util.IPToLong(ServerIpAddrBox.Text))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the account boxes from account 0 or from the second account, the reverse of
+    ''' StoreAccount.
+    ''' </summary>
+    Private Sub ShowAccount(ByVal index As Integer)
+        Dim isdefault As String
+        Dim ipaddr As String
+
+        If index = 0 Then
+            TennantCodeTextBox.Text = Util.Env.ConfigVoIP.tennantcode
+            UserNameTextBox.Text = Util.Env.ConfigVoIP.username
+            PhoneNumberTextBox.Text = Util.Env.ConfigSip.phonenumber
+            AuthIDTextBox.Text = Util.Env.ConfigSip.authID
+            PasswordTextBox.Text = Util.Env.ConfigSip.password
+            RegisterExpiresTextBox.Text = Util.Env.ConfigSip.regexpire
+            ParkedCallsTextBox.Text = Util.Env.ConfigSip.parknumber
+            VoiceMailTextBox.Text = Util.Env.ConfigSip.voicemailnumber
+            ServerPortTextBox.Text = Util.Env.ConfigSip.sipproxyport
+            DomainBox.Text = Util.Env.ConfigSip.connection_domain
+            isdefault = Util.Env.ConfigSip.connection_isdefault
+            ipaddr = Util.Env.ConfigSip.connection_ipaddr
+        Else
+            TennantCodeTextBox.Text = Util.Env.ConfigSub.sub_tennantcode
+            UserNameTextBox.Text = Util.Env.ConfigSub.sub_username
+            PhoneNumberTextBox.Text = Util.Env.ConfigSub.sub_phonenumber
+            AuthIDTextBox.Text = Util.Env.ConfigSub.sub_authid
+            PasswordTextBox.Text = Util.Env.ConfigSub.sub_password
+            RegisterExpiresTextBox.Text = Util.Env.ConfigSub.sub_regexpire
+            ParkedCallsTextBox.Text = Util.Env.ConfigSub.sub_parknumber
+            VoiceMailTextBox.Text = Util.Env.ConfigSub.sub_voicemailnumber
+            ServerPortTextBox.Text = Util.Env.ConfigSub.sub_sipproxyport
+            DomainBox.Text = Util.Env.ConfigSub.sub_connection_domain
+            isdefault = Util.Env.ConfigSub.sub_connection_isdefault
+            ipaddr = Util.Env.ConfigSub.sub_connection_ipaddr
+        End If
+
+        If isdefault = "1" Then
+            IPAddressManualRadioButton.Checked = True
+        ElseIf isdefault = "2" Then
+            DomainManualRadioButton.Checked = True
+        Else
+            IPAddressPopupRadioButton.Checked = True
+        End If
+        ServerIpAddrBox.Text = Util.LongToIP(CLng(ipaddr))
+    End Sub
+
+    ''' <summary>
     ''' CheckedChanged fires on unchecking too. This handler does not test Checked and applies
     ''' the same state either way.
     ''' </summary>
