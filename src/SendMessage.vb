@@ -10,7 +10,7 @@ Module SendMessage
     Public Const WM_SETUPEND As Integer = &H8191
 
     Public Declare Function FindWindow Lib "user32.dll" Alias "FindWindowA" _
-        (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+        (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
     Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" _
         (ByVal hWnd As Integer, ByVal MSG As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Public Declare Function PostMessage Lib "user32.dll" Alias "PostMessageA" _

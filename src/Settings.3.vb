@@ -822,4 +822,305 @@ Partial Public Class Settings
 
 #End Region
 
+#Region " Get Values "
+    '...................................................................................................
+    ' Name : GetValues
+    ' Type : Sub
+    '...................................................................................................
+    ''' <summary>
+    ''' Writes every control back into Util.Env, the reverse of SetValues field by field.
+    ''' </summary>
+    Private Sub GetValues()
+        'Common
+        Util.Env.ConfigVoIP.callpriority = IIf(CallerRingInRadioButton.Checked, "1", "0")
+        Util.Env.ConfigVoIP.callwaittime = CallerRingTextBox.Text
+        Util.Env.ConfigVoIP.btpriority = IIf(TerminationOnRadioButton.Checked, "1", "0")
+        Util.Env.ConfigVoIP.btwaittime = OffTimeTextBox.Text
+        Util.Env.ConfigVoIP.callindisp = IIf(ShowWindowOffRadioButton.Checked, "1", "0")
+        Util.Env.ConfigSip.autoupdate = IIf(AutoUpdateOnRadioButton.Checked, "1", "0")
+        Util.Env.ConfigVoIP.clitheme = SkinComboBox.SelectedValue
+        Util.Env.ConfigVoIP.loglevel = DebugModeComboBox.SelectedValue
+        Util.Env.ConfigVoIP.language = LanguageComboBox.SelectedValue
+        Util.Env.ConfigVoIP.sounddevice_out = OutputComboBox.SelectedValue
+        Util.Env.ConfigVoIP.sounddevice_in = InputComboBox.SelectedValue
+
+        'USB-Extension
+        Util.Env.ConfigVoIP.lastringtone_usb = RingtoneUsbComboBox.SelectedValue
+        Util.Env.ConfigVoIP.extensioncall = RingtoneTable.Rows(UsbIndexSelected(USB_OLD).Internal).Item("VALUE")
+        Util.Env.ConfigVoIP.outsidecall = RingtoneTable.Rows(UsbIndexSelected(USB_OLD).External).Item("VALUE")
+        Util.Env.ConfigVoIP.extensioncall_new = RingLevelTable.Rows(UsbIndexSelected(USB_NEW).Internal).Item("VALUE")
+        Util.Env.ConfigVoIP.outsidecall_new = RingLevelTable.Rows(UsbIndexSelected(USB_NEW).External).Item("VALUE")
+        Util.Env.ConfigVoIP.defaultdev_ringing = IIf(UsePCOnRadioButton.Checked, "1", "0")
+        Util.Env.ConfigVoIP.usb_ringing = IIf(UseUSBPhoneOnRadioButton.Checked, "1", "0")
+
+        'Account
+        StoreAccount(AccountComboBox.SelectedIndex)
+        Util.Env.ConfigSip.siplocalport = ClientPortTextBox.Text
+        Util.Env.ConfigSip.rtpportmin = RTPPortTextBox1.Text
+        Util.Env.ConfigSip.rtpportmax = RTPPortTextBox2.Text
+        Util.Env.ConfigSip.popup_enable = IIf(PopUpOnRadioButton.Checked, "1", "0")
+        Util.Env.ConfigSip.cti_enable = IIf(CTIOnRadioButton.Checked, "1", "0")
+        Util.Env.ConfigSip.cti_connected = IIf(CTI_ConRadioButton.Checked, "1", "0")
+        Util.Env.ConfigSip.popup_nat = IIf(PopUpNatCheckBox.Checked, "1", "0")
+        Util.Env.ConfigSip.cti_url = URLTextBox.Text
+        Util.Env.ConfigSip.cloud_id = CloudUserIdTextBox.Text
+        Util.Env.ConfigSip.cloud_pw = CloudPasswordTextBox.Text
+        Util.Env.ConfigSip.cloud_customer = CustomerIdTextBox.Text
+        Util.Env.ConfigSip.popup_ipaddr = CStr(Util.IPToLong(PopUpIpAddrBox.Text))
+        Util.Env.ConfigSip.popup_port = PopUpPortTextBox.Text
+        Util.Env.ConfigSip.popup_keepalive = PopUpKeepaliveTextBox.Text
+
+        'LineRings1
+        Util.Env.ConfigVoIP.outsidenumber1 = LineTextBox1.Text
+        Util.Env.ConfigVoIP.outsidenumber2 = LineTextBox2.Text
+        Util.Env.ConfigVoIP.outsidenumber3 = LineTextBox3.Text
+        Util.Env.ConfigVoIP.outsidenumber4 = LineTextBox4.Text
+        Util.Env.ConfigVoIP.outsidenumber5 = LineTextBox5.Text
+        Util.Env.ConfigVoIP.outsidenumber6 = LineTextBox6.Text
+        Util.Env.ConfigVoIP.outsidenumber7 = LineTextBox7.Text
+        Util.Env.ConfigVoIP.outsidenumber8 = LineTextBox8.Text
+        Util.Env.ConfigVoIP.outsidenumber9 = LineTextBox9.Text
+        Util.Env.ConfigVoIP.outsidenumber10 = LineTextBox10.Text
+        Util.Env.ConfigVoIP.outsidenumber11 = LineTextBox11.Text
+        Util.Env.ConfigVoIP.outsidenumber12 = LineTextBox12.Text
+        Util.Env.ConfigVoIP.outsidenumber13 = LineTextBox13.Text
+        Util.Env.ConfigVoIP.outsidenumber14 = LineTextBox14.Text
+        Util.Env.ConfigVoIP.outsidenumber15 = LineTextBox15.Text
+        Util.Env.ConfigVoIP.outsidenumber16 = LineTextBox16.Text
+        Util.Env.ConfigVoIP.outsidenumber17 = LineTextBox17.Text
+        Util.Env.ConfigVoIP.outsidenumber18 = LineTextBox18.Text
+        Util.Env.ConfigVoIP.outsidenumber19 = LineTextBox19.Text
+        Util.Env.ConfigVoIP.outsidenumber20 = LineTextBox20.Text
+        Util.Env.ConfigVoIP.outsidenumber21 = LineTextBox21.Text
+        Util.Env.ConfigVoIP.outsidenumber22 = LineTextBox22.Text
+        Util.Env.ConfigVoIP.outsidenumber23 = LineTextBox23.Text
+        Util.Env.ConfigVoIP.outsidenumber24 = LineTextBox24.Text
+        Util.Env.ConfigVoIP.outsidenumber25 = LineTextBox25.Text
+        Util.Env.ConfigVoIP.outsidenumber26 = LineTextBox26.Text
+        Util.Env.ConfigVoIP.outsidenumber27 = LineTextBox27.Text
+        Util.Env.ConfigVoIP.outsidenumber28 = LineTextBox28.Text
+        Util.Env.ConfigVoIP.outsidenumber29 = LineTextBox29.Text
+        Util.Env.ConfigVoIP.outsidenumber30 = LineTextBox30.Text
+        Util.Env.ConfigVoIP.outsidenumber31 = LineTextBox31.Text
+        Util.Env.ConfigVoIP.outsidenumber32 = LineTextBox32.Text
+        Util.Env.ConfigVoIP.outsidenumber33 = LineTextBox33.Text
+        Util.Env.ConfigVoIP.outsidenumber34 = LineTextBox34.Text
+        Util.Env.ConfigVoIP.outsidenumber35 = LineTextBox35.Text
+        Util.Env.ConfigVoIP.outsidenumber36 = LineTextBox36.Text
+        Util.Env.ConfigVoIP.outsidenumber37 = LineTextBox37.Text
+        Util.Env.ConfigVoIP.outsidenumber38 = LineTextBox38.Text
+        Util.Env.ConfigVoIP.outsidenumber39 = LineTextBox39.Text
+        Util.Env.ConfigVoIP.outsidenumber40 = LineTextBox40.Text
+        Util.Env.ConfigVoIP.outsidenumber41 = LineTextBox41.Text
+        Util.Env.ConfigVoIP.outsidenumber42 = LineTextBox42.Text
+        Util.Env.ConfigVoIP.outsidenumber43 = LineTextBox43.Text
+        Util.Env.ConfigVoIP.outsidenumber44 = LineTextBox44.Text
+        Util.Env.ConfigVoIP.outsidenumber45 = LineTextBox45.Text
+        Util.Env.ConfigVoIP.outsidenumber46 = LineTextBox46.Text
+        Util.Env.ConfigVoIP.outsidenumber47 = LineTextBox47.Text
+        Util.Env.ConfigVoIP.outsidenumber48 = LineTextBox48.Text
+        Util.Env.ConfigVoIP.outsidenumber49 = LineTextBox49.Text
+        Util.Env.ConfigVoIP.outsidenumber50 = LineTextBox50.Text
+        Util.Env.ConfigVoIP.outsidenumber51 = LineTextBox51.Text
+        Util.Env.ConfigVoIP.outsidenumber52 = LineTextBox52.Text
+        Util.Env.ConfigVoIP.outsidenumber53 = LineTextBox53.Text
+        Util.Env.ConfigVoIP.outsidenumber54 = LineTextBox54.Text
+        Util.Env.ConfigVoIP.outsidenumber55 = LineTextBox55.Text
+        Util.Env.ConfigVoIP.outsidenumber56 = LineTextBox56.Text
+        Util.Env.ConfigVoIP.outsidenumber57 = LineTextBox57.Text
+        Util.Env.ConfigVoIP.outsidenumber58 = LineTextBox58.Text
+        Util.Env.ConfigVoIP.outsidenumber59 = LineTextBox59.Text
+        Util.Env.ConfigVoIP.outsidenumber60 = LineTextBox60.Text
+
+        Util.Env.ConfigVoIP.outsidename1 = LineNameTextBox1.Text
+        Util.Env.ConfigVoIP.outsidename2 = LineNameTextBox2.Text
+        Util.Env.ConfigVoIP.outsidename3 = LineNameTextBox3.Text
+        Util.Env.ConfigVoIP.outsidename4 = LineNameTextBox4.Text
+        Util.Env.ConfigVoIP.outsidename5 = LineNameTextBox5.Text
+        Util.Env.ConfigVoIP.outsidename6 = LineNameTextBox6.Text
+        Util.Env.ConfigVoIP.outsidename7 = LineNameTextBox7.Text
+        Util.Env.ConfigVoIP.outsidename8 = LineNameTextBox8.Text
+        Util.Env.ConfigVoIP.outsidename9 = LineNameTextBox9.Text
+        Util.Env.ConfigVoIP.outsidename10 = LineNameTextBox10.Text
+        Util.Env.ConfigVoIP.outsidename11 = LineNameTextBox11.Text
+        Util.Env.ConfigVoIP.outsidename12 = LineNameTextBox12.Text
+        Util.Env.ConfigVoIP.outsidename13 = LineNameTextBox13.Text
+        Util.Env.ConfigVoIP.outsidename14 = LineNameTextBox14.Text
+        Util.Env.ConfigVoIP.outsidename15 = LineNameTextBox15.Text
+        Util.Env.ConfigVoIP.outsidename16 = LineNameTextBox16.Text
+        Util.Env.ConfigVoIP.outsidename17 = LineNameTextBox17.Text
+        Util.Env.ConfigVoIP.outsidename18 = LineNameTextBox18.Text
+        Util.Env.ConfigVoIP.outsidename19 = LineNameTextBox19.Text
+        Util.Env.ConfigVoIP.outsidename20 = LineNameTextBox20.Text
+        Util.Env.ConfigVoIP.outsidename21 = LineNameTextBox21.Text
+        Util.Env.ConfigVoIP.outsidename22 = LineNameTextBox22.Text
+        Util.Env.ConfigVoIP.outsidename23 = LineNameTextBox23.Text
+        Util.Env.ConfigVoIP.outsidename24 = LineNameTextBox24.Text
+        Util.Env.ConfigVoIP.outsidename25 = LineNameTextBox25.Text
+        Util.Env.ConfigVoIP.outsidename26 = LineNameTextBox26.Text
+        Util.Env.ConfigVoIP.outsidename27 = LineNameTextBox27.Text
+        Util.Env.ConfigVoIP.outsidename28 = LineNameTextBox28.Text
+        Util.Env.ConfigVoIP.outsidename29 = LineNameTextBox29.Text
+        Util.Env.ConfigVoIP.outsidename30 = LineNameTextBox30.Text
+        Util.Env.ConfigVoIP.outsidename31 = LineNameTextBox31.Text
+        Util.Env.ConfigVoIP.outsidename32 = LineNameTextBox32.Text
+        Util.Env.ConfigVoIP.outsidename33 = LineNameTextBox33.Text
+        Util.Env.ConfigVoIP.outsidename34 = LineNameTextBox34.Text
+        Util.Env.ConfigVoIP.outsidename35 = LineNameTextBox35.Text
+        Util.Env.ConfigVoIP.outsidename36 = LineNameTextBox36.Text
+        Util.Env.ConfigVoIP.outsidename37 = LineNameTextBox37.Text
+        Util.Env.ConfigVoIP.outsidename38 = LineNameTextBox38.Text
+        Util.Env.ConfigVoIP.outsidename39 = LineNameTextBox39.Text
+        Util.Env.ConfigVoIP.outsidename40 = LineNameTextBox40.Text
+        Util.Env.ConfigVoIP.outsidename41 = LineNameTextBox41.Text
+        Util.Env.ConfigVoIP.outsidename42 = LineNameTextBox42.Text
+        Util.Env.ConfigVoIP.outsidename43 = LineNameTextBox43.Text
+        Util.Env.ConfigVoIP.outsidename44 = LineNameTextBox44.Text
+        Util.Env.ConfigVoIP.outsidename45 = LineNameTextBox45.Text
+        Util.Env.ConfigVoIP.outsidename46 = LineNameTextBox46.Text
+        Util.Env.ConfigVoIP.outsidename47 = LineNameTextBox47.Text
+        Util.Env.ConfigVoIP.outsidename48 = LineNameTextBox48.Text
+        Util.Env.ConfigVoIP.outsidename49 = LineNameTextBox49.Text
+        Util.Env.ConfigVoIP.outsidename50 = LineNameTextBox50.Text
+        Util.Env.ConfigVoIP.outsidename51 = LineNameTextBox51.Text
+        Util.Env.ConfigVoIP.outsidename52 = LineNameTextBox52.Text
+        Util.Env.ConfigVoIP.outsidename53 = LineNameTextBox53.Text
+        Util.Env.ConfigVoIP.outsidename54 = LineNameTextBox54.Text
+        Util.Env.ConfigVoIP.outsidename55 = LineNameTextBox55.Text
+        Util.Env.ConfigVoIP.outsidename56 = LineNameTextBox56.Text
+        Util.Env.ConfigVoIP.outsidename57 = LineNameTextBox57.Text
+        Util.Env.ConfigVoIP.outsidename58 = LineNameTextBox58.Text
+        Util.Env.ConfigVoIP.outsidename59 = LineNameTextBox59.Text
+        Util.Env.ConfigVoIP.outsidename60 = LineNameTextBox60.Text
+
+        Util.Env.ConfigVoIP.outsidecall1 = LineRingComboBox1.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall2 = LineRingComboBox2.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall3 = LineRingComboBox3.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall4 = LineRingComboBox4.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall5 = LineRingComboBox5.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall6 = LineRingComboBox6.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall7 = LineRingComboBox7.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall8 = LineRingComboBox8.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall9 = LineRingComboBox9.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall10 = LineRingComboBox10.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall11 = LineRingComboBox11.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall12 = LineRingComboBox12.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall13 = LineRingComboBox13.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall14 = LineRingComboBox14.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall15 = LineRingComboBox15.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall16 = LineRingComboBox16.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall17 = LineRingComboBox17.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall18 = LineRingComboBox18.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall19 = LineRingComboBox19.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall20 = LineRingComboBox20.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall21 = LineRingComboBox21.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall22 = LineRingComboBox22.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall23 = LineRingComboBox23.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall24 = LineRingComboBox24.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall25 = LineRingComboBox25.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall26 = LineRingComboBox26.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall27 = LineRingComboBox27.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall28 = LineRingComboBox28.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall29 = LineRingComboBox29.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall30 = LineRingComboBox30.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall31 = LineRingComboBox31.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall32 = LineRingComboBox32.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall33 = LineRingComboBox33.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall34 = LineRingComboBox34.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall35 = LineRingComboBox35.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall36 = LineRingComboBox36.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall37 = LineRingComboBox37.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall38 = LineRingComboBox38.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall39 = LineRingComboBox39.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall40 = LineRingComboBox40.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall41 = LineRingComboBox41.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall42 = LineRingComboBox42.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall43 = LineRingComboBox43.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall44 = LineRingComboBox44.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall45 = LineRingComboBox45.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall46 = LineRingComboBox46.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall47 = LineRingComboBox47.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall48 = LineRingComboBox48.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall49 = LineRingComboBox49.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall50 = LineRingComboBox50.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall51 = LineRingComboBox51.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall52 = LineRingComboBox52.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall53 = LineRingComboBox53.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall54 = LineRingComboBox54.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall55 = LineRingComboBox55.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall56 = LineRingComboBox56.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall57 = LineRingComboBox57.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall58 = LineRingComboBox58.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall59 = LineRingComboBox59.SelectedValue
+        Util.Env.ConfigVoIP.outsidecall60 = LineRingComboBox60.SelectedValue
+
+        'LineRings2
+        Util.Env.ConfigVoIP.linefunc1 = CheckLineButtonValue(LineFuncComboBox1.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc2 = CheckLineButtonValue(LineFuncComboBox2.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc3 = CheckLineButtonValue(LineFuncComboBox3.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc4 = CheckLineButtonValue(LineFuncComboBox4.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc5 = CheckLineButtonValue(LineFuncComboBox5.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc6 = CheckLineButtonValue(LineFuncComboBox6.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc7 = CheckLineButtonValue(LineFuncComboBox7.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc8 = CheckLineButtonValue(LineFuncComboBox8.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc9 = CheckLineButtonValue(LineFuncComboBox9.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc10 = CheckLineButtonValue(LineFuncComboBox10.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc11 = CheckLineButtonValue(LineFuncComboBox11.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc12 = CheckLineButtonValue(LineFuncComboBox12.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc13 = CheckLineButtonValue(LineFuncComboBox13.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc14 = CheckLineButtonValue(LineFuncComboBox14.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc15 = CheckLineButtonValue(LineFuncComboBox15.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc16 = CheckLineButtonValue(LineFuncComboBox16.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc17 = CheckLineButtonValue(LineFuncComboBox17.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc18 = CheckLineButtonValue(LineFuncComboBox18.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc19 = CheckLineButtonValue(LineFuncComboBox19.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc20 = CheckLineButtonValue(LineFuncComboBox20.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc21 = CheckLineButtonValue(LineFuncComboBox21.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc22 = CheckLineButtonValue(LineFuncComboBox22.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc23 = CheckLineButtonValue(LineFuncComboBox23.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc24 = CheckLineButtonValue(LineFuncComboBox24.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc25 = CheckLineButtonValue(LineFuncComboBox25.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc26 = CheckLineButtonValue(LineFuncComboBox26.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc27 = CheckLineButtonValue(LineFuncComboBox27.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc28 = CheckLineButtonValue(LineFuncComboBox28.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc29 = CheckLineButtonValue(LineFuncComboBox29.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc30 = CheckLineButtonValue(LineFuncComboBox30.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc31 = CheckLineButtonValue(LineFuncComboBox31.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc32 = CheckLineButtonValue(LineFuncComboBox32.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc33 = CheckLineButtonValue(LineFuncComboBox33.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc34 = CheckLineButtonValue(LineFuncComboBox34.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc35 = CheckLineButtonValue(LineFuncComboBox35.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc36 = CheckLineButtonValue(LineFuncComboBox36.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc37 = CheckLineButtonValue(LineFuncComboBox37.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc38 = CheckLineButtonValue(LineFuncComboBox38.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc39 = CheckLineButtonValue(LineFuncComboBox39.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc40 = CheckLineButtonValue(LineFuncComboBox40.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc41 = CheckLineButtonValue(LineFuncComboBox41.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc42 = CheckLineButtonValue(LineFuncComboBox42.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc43 = CheckLineButtonValue(LineFuncComboBox43.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc44 = CheckLineButtonValue(LineFuncComboBox44.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc45 = CheckLineButtonValue(LineFuncComboBox45.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc46 = CheckLineButtonValue(LineFuncComboBox46.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc47 = CheckLineButtonValue(LineFuncComboBox47.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc48 = CheckLineButtonValue(LineFuncComboBox48.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc49 = CheckLineButtonValue(LineFuncComboBox49.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc50 = CheckLineButtonValue(LineFuncComboBox50.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc51 = CheckLineButtonValue(LineFuncComboBox51.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc52 = CheckLineButtonValue(LineFuncComboBox52.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc53 = CheckLineButtonValue(LineFuncComboBox53.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc54 = CheckLineButtonValue(LineFuncComboBox54.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc55 = CheckLineButtonValue(LineFuncComboBox55.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc56 = CheckLineButtonValue(LineFuncComboBox56.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc57 = CheckLineButtonValue(LineFuncComboBox57.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc58 = CheckLineButtonValue(LineFuncComboBox58.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc59 = CheckLineButtonValue(LineFuncComboBox59.SelectedValue)
+        Util.Env.ConfigVoIP.linefunc60 = CheckLineButtonValue(LineFuncComboBox60.SelectedValue)
+
+        Util.Env.ConfigVoIP.linepanel_dispinit = IIf(LastDialPanelDisplaySaveOnRadioButton.Checked, "1", "0")
+        Util.Env.ConfigVoIP.linepanel_dispcalled = IIf(CalledDialPanelDisplayRadioOnButton.Checked, "1", "0")
+    End Sub
+    '...................................................................................................
+
+#End Region
+
 End Class

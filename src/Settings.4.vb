@@ -272,25 +272,25 @@ Partial Public Class Settings
     ''' CheckedChanged fires on unchecking too. This handler does not test Checked and applies
     ''' the same state either way.
     ''' </summary>
-    Private Sub DomainManualRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub DomainManualRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles DomainManualRadioButton.CheckedChanged
         ServerIpAddrBox.Enabled = False
         DomainBox.Enabled = True
         PopupGroup.Enabled = True
     End Sub
 
-    Private Sub IPAddressPopupRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub IPAddressPopupRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles IPAddressPopupRadioButton.CheckedChanged
         ServerIpAddrBox.Enabled = False
         PopupGroup.Enabled = False
         DomainBox.Enabled = False
     End Sub
 
-    Private Sub IPAddressManualRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub IPAddressManualRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles IPAddressManualRadioButton.CheckedChanged
         ServerIpAddrBox.Enabled = True
         PopupGroup.Enabled = True
         DomainBox.Enabled = False
     End Sub
 
-    Private Sub LineDeviceComboBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub LineDeviceComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LineDeviceComboBox.SelectedIndexChanged
         Dim value As Boolean = True
         ' Only the first device entry enables the 60 ring combo boxes. Any other index,
         ' including -1, disables them.
@@ -527,7 +527,7 @@ Partial Public Class Settings
         End If
     End Sub
 
-    Private Sub PopUpOnRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PopUpOnRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles PopUpOnRadioButton.CheckedChanged
         PopUpSettingsGroupBox.Enabled = True
         CTITab.Enabled = False
         ' Setting this raises CTIOffRadioButton_CheckedChanged, which disables URLTextBox.
@@ -535,19 +535,120 @@ Partial Public Class Settings
         CloudTab.Enabled = False
     End Sub
 
-    Private Sub PopUpOffRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PopUpOffRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles PopUpOffRadioButton.CheckedChanged
         PopUpSettingsGroupBox.Enabled = False
         CTITab.Enabled = True
         CloudTab.Enabled = True
     End Sub
 
-    Private Sub CTIOnRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CTIOnRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles CTIOnRadioButton.CheckedChanged
         URLTextBox.Enabled = True
     End Sub
 
-    Private Sub CTIOffRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CTIOffRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles CTIOffRadioButton.CheckedChanged
         URLTextBox.Enabled = False
     End Sub
+
+    ''' <summary>
+    ''' Checks the fields, writes the settings file and, if the user wants, tells the phone to
+    ''' restart. A failed check or write keeps the form open.
+    ''' </summary>
+    Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
+        If Not CheckValues() Then
+            Exit Sub
+        End If
+
+        GetValues()
+        If Not SaveConfig() Then
+            MessageBox.Show(My.Resources.ID_FAILSAVE_SETTING, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        If MessageBox.Show(My.Resources.ID_RESTART_MSG, Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            SendMsg(WINNAME_GUI, WM_RESTART, 0, 0)
+        End If
+        Me.Close()
+    End Sub
+
+    Private Sub ExitButton_Click(sender As Object, e As EventArgs) Handles ExitButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Settings_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        SendMsg(WINNAME_GUI, WM_SETUPEND, 0, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Checks each field that a message names, tab by tab, and stops at the first failure.
+    ''' </summary>
+    Private Function CheckValues() As Boolean
+        If Not (CheckField(CallerRingTextBox.Text <> "", My.Resources.ID_OUTWAITTIME_1, CallerRingTextBox) AndAlso
+                CheckField(Regex.IsMatch(CallerRingTextBox.Text, MatchNumeric), My.Resources.ID_OUTWAITTIME_2, CallerRingTextBox) AndAlso
+                CheckField(InRange(CallerRingTextBox.Text, 1, 99), My.Resources.ID_OUTWAITTIME_3, CallerRingTextBox) AndAlso
+                CheckField(Regex.IsMatch(OffTimeTextBox.Text, MatchNumeric), My.Resources.ID_OFFTIME_1, OffTimeTextBox) AndAlso
+                CheckField(InRange(OffTimeTextBox.Text, 1, 99), My.Resources.ID_OFFTIME_2, OffTimeTextBox)) Then
+            Return False
+        End If
+
+        For line As Integer = 1 To LINE_COUNT
+            Dim textBox As TextBox = DirectCast(Me.Controls.Find("LineTextBox" & line, True)(0), TextBox)
+            If textBox.Text <> "" AndAlso Not CheckField(Regex.IsMatch(textBox.Text, MatchNumericAsterisk), My.Resources.ID_LINENUM_1 & line & My.Resources.ID_LINENUM_2, textBox) Then
+                Return False
+            End If
+        Next
+
+        Return (TennantCodeTextBox.Text = "" OrElse CheckField(Regex.IsMatch(TennantCodeTextBox.Text, MatchAlphanumeric), My.Resources.ID_TENNANTCODE, TennantCodeTextBox)) AndAlso
+            CheckField(UserNameTextBox.Text.Trim() <> "", My.Resources.ID_USERNAME, UserNameTextBox) AndAlso
+            CheckField(Regex.IsMatch(PhoneNumberTextBox.Text, MatchNumeric), My.Resources.ID_PHONENUMBER, PhoneNumberTextBox) AndAlso
+            CheckField(Regex.IsMatch(AuthIDTextBox.Text, MatchAlphanumeric), My.Resources.ID_AUTHID, AuthIDTextBox) AndAlso
+            CheckField(Regex.IsMatch(PasswordTextBox.Text, MatchAlphanumeric), My.Resources.ID_PASSWORD, PasswordTextBox) AndAlso
+            CheckField(Regex.IsMatch(RegisterExpiresTextBox.Text, MatchNumeric), My.Resources.ID_REGISTEREXPIRES_1, RegisterExpiresTextBox) AndAlso
+            CheckField(InRange(RegisterExpiresTextBox.Text, 60, 3600), My.Resources.ID_REGISTEREXPIRES_2, RegisterExpiresTextBox) AndAlso
+            CheckField(Regex.IsMatch(ParkedCallsTextBox.Text, MatchNumericAsterisk), My.Resources.ID_PARKCALLNUM, ParkedCallsTextBox) AndAlso
+            CheckField(Regex.IsMatch(VoiceMailTextBox.Text, MatchNumericAsterisk), My.Resources.ID_VICEMAILNUM, VoiceMailTextBox) AndAlso
+            CheckField(Not IPAddressManualRadioButton.Checked OrElse Regex.IsMatch(ServerIpAddrBox.Text, MatchIPv4), My.Resources.ID_SERVERIPADD, ServerIpAddrBox) AndAlso
+            CheckField(Not DomainManualRadioButton.Checked OrElse DomainBox.Text.Trim() <> "", My.Resources.ID_SERVERDOMAIN, DomainBox) AndAlso
+            CheckField(Regex.IsMatch(ServerPortTextBox.Text, MatchNumeric), My.Resources.ID_SERVERSIP_1, ServerPortTextBox) AndAlso
+            CheckField(InRange(ServerPortTextBox.Text, 1, 65535), My.Resources.ID_SERVERSIP_2, ServerPortTextBox) AndAlso
+            CheckField(Regex.IsMatch(ClientPortTextBox.Text, MatchNumeric), My.Resources.ID_CLIENTSIP_1, ClientPortTextBox) AndAlso
+            CheckField(InRange(ClientPortTextBox.Text, 1, 65535), My.Resources.ID_CLIENTSIP_2, ClientPortTextBox) AndAlso
+            CheckField(Regex.IsMatch(RTPPortTextBox1.Text, MatchNumeric), My.Resources.ID_CLIENTRTP_1, RTPPortTextBox1) AndAlso
+            CheckField(Regex.IsMatch(RTPPortTextBox2.Text, MatchNumeric), My.Resources.ID_CLIENTRTP_2, RTPPortTextBox2) AndAlso
+            CheckField(InRange(RTPPortTextBox1.Text, 1, 65535) AndAlso InRange(RTPPortTextBox2.Text, 1, 65535), My.Resources.ID_CLIENTRTP_3, RTPPortTextBox1) AndAlso
+            CheckField(CLng(RTPPortTextBox1.Text) < CLng(RTPPortTextBox2.Text), My.Resources.ID_CLIENTRTP_4, RTPPortTextBox1) AndAlso
+            (Not PopUpOnRadioButton.Checked OrElse
+                (CheckField(PopUpIpAddrBox.Text <> "", My.Resources.ID_POPUPADD_1, PopUpIpAddrBox) AndAlso
+                 CheckField(Regex.IsMatch(PopUpIpAddrBox.Text, MatchIPv4), My.Resources.ID_POPUPADD_2, PopUpIpAddrBox) AndAlso
+                 CheckField(Regex.IsMatch(PopUpPortTextBox.Text, MatchNumeric), My.Resources.ID_POPUPADD_3, PopUpPortTextBox) AndAlso
+                 CheckField(InRange(PopUpPortTextBox.Text, 1, 65535), My.Resources.ID_POPUPADD_4, PopUpPortTextBox) AndAlso
+                 CheckField(PopUpKeepaliveTextBox.Text <> "", My.Resources.ID_KEEPALIVE_1, PopUpKeepaliveTextBox) AndAlso
+                 CheckField(Regex.IsMatch(PopUpKeepaliveTextBox.Text, MatchNumeric), My.Resources.ID_KEEPALIVE_2, PopUpKeepaliveTextBox) AndAlso
+                 CheckField(InRange(PopUpKeepaliveTextBox.Text, 1, 3600), My.Resources.ID_KEEPALIVE_3, PopUpKeepaliveTextBox)))
+    End Function
+
+    ''' <summary>
+    ''' On a failed check shows the message, selects the tab that holds the field and focuses it.
+    ''' </summary>
+    Private Function CheckField(ByVal ok As Boolean, ByVal message As String, ByVal field As Control) As Boolean
+        If Not ok Then
+            MessageBox.Show(message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Dim page As Control = field.Parent
+            While Not TypeOf page Is TabPage
+                page = page.Parent
+            End While
+            SettingsTabControl.SelectedTab = page
+            field.Focus()
+        End If
+        Return ok
+    End Function
+
+    ''' <summary>
+    ''' True for a text of digits whose value lies from min to max.
+    ''' </summary>
+    Private Function InRange(ByVal text As String, ByVal min As Long, ByVal max As Long) As Boolean
+        Dim value As Long
+        Return Long.TryParse(text, value) AndAlso min <= value AndAlso value <= max
+    End Function
 
     Private Sub ServerGroup_Enter(sender As Object, e As EventArgs)
 
