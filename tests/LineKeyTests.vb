@@ -1,0 +1,40 @@
+Public Class LineKeyTests
+
+    <Fact>
+    Public Sub EachLineFunctionFillsAnEmptyLineWithoutAsking()
+        Using form As Settings = Open(Nothing)
+            form.PhoneNumberTextBox.Text = "305"
+            Dim asked As List(Of String) = Answer(
+                Sub()
+                    form.LineFuncComboBox1.SelectedIndex = 1
+                    form.LineFuncComboBox2.SelectedIndex = 2
+                    form.LineFuncComboBox3.SelectedIndex = 3
+                    form.LineFuncComboBox4.SelectedIndex = 5
+                End Sub, DialogResult.No)
+
+            Assert.Empty(asked)
+            Assert.Equal("*2191305", form.LineTextBox1.Text)
+            Assert.Equal("*21", form.LineTextBox2.Text)
+            Assert.Equal("305", form.LineTextBox3.Text)
+            Assert.Equal("", form.LineTextBox4.Text)
+            Assert.Equal(Global.FenveVex.My.Resources.ID_LINE_FUNC_10, form.LineNameTextBox4.Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(DialogResult.Yes, 5, "", "見出し")>
+    <InlineData(DialogResult.No, 0, "0399", "")>
+    <InlineData(DialogResult.Yes, 3, "301", "")>
+    Public Sub OverAnotherNumberItAsksFirst(ByVal reply As DialogResult, ByVal index As Integer, ByVal number As String, ByVal name As String)
+        Using form As Settings = Open(Nothing)
+            form.LineTextBox6.Text = "0399"
+            Dim asked As List(Of String) = Answer(Sub() form.LineFuncComboBox6.SelectedIndex = If(index = 0, 5, index), reply)
+
+            Assert.Single(asked)
+            Assert.Equal(index, form.LineFuncComboBox6.SelectedIndex)
+            Assert.Equal(number, form.LineTextBox6.Text)
+            Assert.Equal(If(name = "", "", Global.FenveVex.My.Resources.ID_LINE_FUNC_10), form.LineNameTextBox6.Text)
+        End Using
+    End Sub
+
+End Class
