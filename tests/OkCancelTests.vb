@@ -32,6 +32,13 @@ Public Class OkCancelTests
         Assert.Equal("1", env.ConfigSip.popup_enable)
         Assert.Equal("carol", env.ConfigVoIP.username)
         Assert.Equal(messages.Split(" "c), Posted())
+
+        Using again As New Settings
+            again.Show()
+            Assert.Equal("RINGER_4", again.LineRingComboBox3.SelectedValue)
+            Assert.Equal("carol", again.UserNameTextBox.Text)
+            Assert.True(again.CalledDialPanelDisplayRadioOnButton.Checked)
+        End Using
     End Sub
 
     <Fact>
