@@ -22,18 +22,18 @@ Public Class LineKeyTests
     End Sub
 
     <Theory>
-    <InlineData(DialogResult.Yes, 5, "", "見出し")>
-    <InlineData(DialogResult.No, 0, "0399", "")>
-    <InlineData(DialogResult.Yes, 3, "301", "")>
-    Public Sub OverAnotherNumberItAsksFirst(ByVal reply As DialogResult, ByVal index As Integer, ByVal number As String, ByVal name As String)
+    <InlineData(DialogResult.Yes, 5, 5, "", True)>
+    <InlineData(DialogResult.No, 5, 0, "0399", False)>
+    <InlineData(DialogResult.Yes, 3, 3, "301", False)>
+    Public Sub OverAnotherNumberItAsksFirst(ByVal reply As DialogResult, ByVal chosen As Integer, ByVal shown As Integer, ByVal number As String, ByVal named As Boolean)
         Using form As Settings = Open(Nothing)
             form.LineTextBox6.Text = "0399"
-            Dim asked As List(Of String) = Answer(Sub() form.LineFuncComboBox6.SelectedIndex = If(index = 0, 5, index), reply)
+            Dim asked As List(Of String) = Answer(Sub() form.LineFuncComboBox6.SelectedIndex = chosen, reply)
 
             Assert.Single(asked)
-            Assert.Equal(index, form.LineFuncComboBox6.SelectedIndex)
+            Assert.Equal(shown, form.LineFuncComboBox6.SelectedIndex)
             Assert.Equal(number, form.LineTextBox6.Text)
-            Assert.Equal(If(name = "", "", Global.FenveVex.My.Resources.ID_LINE_FUNC_10), form.LineNameTextBox6.Text)
+            Assert.Equal(If(named, Global.FenveVex.My.Resources.ID_LINE_FUNC_10, ""), form.LineNameTextBox6.Text)
         End Using
     End Sub
 
