@@ -503,6 +503,7 @@ Partial Public Class Settings
                     ' again. A Tag that is still Nothing converts to index 0.
                     RemoveHandler lineFuncComboBox.SelectedIndexChanged, AddressOf LineFuncComboBox_SelectedIndexChanged
                     lineFuncComboBox.SelectedIndex = lineFuncComboBox.Tag
+                    SavedLineFuncIndex(line - 1) = lineFuncComboBox.SelectedIndex
                     AddHandler lineFuncComboBox.SelectedIndexChanged, AddressOf LineFuncComboBox_SelectedIndexChanged
                 End If
             Else
@@ -520,6 +521,7 @@ Partial Public Class Settings
                     ElseIf result = Windows.Forms.DialogResult.No Then
                         RemoveHandler lineFuncComboBox.SelectedIndexChanged, AddressOf LineFuncComboBox_SelectedIndexChanged
                         lineFuncComboBox.SelectedIndex = lineFuncComboBox.Tag
+                        SavedLineFuncIndex(line - 1) = lineFuncComboBox.SelectedIndex
                         AddHandler lineFuncComboBox.SelectedIndexChanged, AddressOf LineFuncComboBox_SelectedIndexChanged
                     End If
                 End If

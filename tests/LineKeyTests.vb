@@ -25,6 +25,7 @@ Public Class LineKeyTests
     <InlineData(DialogResult.Yes, 5, 5, "", True)>
     <InlineData(DialogResult.No, 5, 0, "0399", False)>
     <InlineData(DialogResult.Yes, 3, 3, "301", False)>
+    <InlineData(DialogResult.No, 3, 0, "0399", False)>
     Public Sub OverAnotherNumberItAsksFirst(ByVal reply As DialogResult, ByVal chosen As Integer, ByVal shown As Integer, ByVal number As String, ByVal named As Boolean)
         Using form As Settings = Open(Nothing)
             form.LineTextBox6.Text = "0399"
@@ -34,6 +35,11 @@ Public Class LineKeyTests
             Assert.Equal(shown, form.LineFuncComboBox6.SelectedIndex)
             Assert.Equal(number, form.LineTextBox6.Text)
             Assert.Equal(If(named, Global.FenveVex.My.Resources.ID_LINE_FUNC_10, ""), form.LineNameTextBox6.Text)
+            ' After a "No" the same function may be chosen again, and it asks again.
+            If reply = DialogResult.No Then
+                Assert.Single(Answer(Sub() form.LineFuncComboBox6.SelectedIndex = chosen, DialogResult.No))
+                Assert.Equal(0, form.LineFuncComboBox6.SelectedIndex)
+            End If
         End Using
     End Sub
 
