@@ -35,7 +35,7 @@ Module SendMessage
         If Not IsDBNull(lpszWinName) And Msg <> Nothing Then
             ' Nothing as class name matches by window title only.
             iHWND = FindWindow(Nothing, lpszWinName)
-            If Not (IsDBNull(iHWND)) Then
+            If iHWND <> 0 Then
                 Call PostMessage(iHWND, Msg, wParam, lParam)
             End If
         End If

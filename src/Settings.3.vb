@@ -290,9 +290,9 @@ Partial Public Class Settings
             End If
 
             DomainBox.Text = Util.Env.ConfigSip.connection_domain
-            ' CLng throws InvalidCastException on an empty or non-numeric string. The Catch then
-            ' ends the load, and every control from here on keeps its previous content.
-            ServerIpAddrBox.Text = Util.LongToIP(CLng(Util.Env.ConfigSip.connection_ipaddr))
+            ' Val reads an empty or non-numeric stored address as 0, as IPToLong writes an address
+            ' it can't parse, so the box shows 0.0.0.0 and the load goes on.
+            ServerIpAddrBox.Text = Util.LongToIP(Val(Util.Env.ConfigSip.connection_ipaddr))
             ServerPortTextBox.Text = Util.Env.ConfigSip.sipproxyport
 
             ClientPortTextBox.Text = Util.Env.ConfigSip.siplocalport
@@ -343,9 +343,8 @@ Partial Public Class Settings
             CloudPasswordTextBox.Text = Util.Env.ConfigSip.cloud_pw
             CustomerIdTextBox.Text = Util.Env.ConfigSip.cloud_customer
 
-            ' CLng fails on an empty or non-numeric string the same way as the server address, and
-            ' skips everything after this line.
-            PopUpIpAddrBox.Text = Util.LongToIP(CLng(Util.Env.ConfigSip.popup_ipaddr))
+            ' Val reads an empty or non-numeric address as 0, the same way as the server address.
+            PopUpIpAddrBox.Text = Util.LongToIP(Val(Util.Env.ConfigSip.popup_ipaddr))
             PopUpPortTextBox.Text = Util.Env.ConfigSip.popup_port
             PopUpKeepaliveTextBox.Text = Util.Env.ConfigSip.popup_keepalive
 

@@ -265,7 +265,7 @@ Partial Public Class Settings
         Else
             IPAddressPopupRadioButton.Checked = True
         End If
-        ServerIpAddrBox.Text = Util.LongToIP(CLng(ipaddr))
+        ServerIpAddrBox.Text = Util.LongToIP(Val(ipaddr))
     End Sub
 
     ''' <summary>

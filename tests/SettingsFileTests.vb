@@ -30,4 +30,21 @@ Public Class SettingsFileTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EmptyOrNonNumericStoredAddressesLeaveNoBoxUnfilled()
+        Dim env As EnvConfig = Defaults()
+        env.ConfigSip.connection_ipaddr = ""
+        env.ConfigSip.popup_ipaddr = "abc"
+        env.ConfigSub.sub_connection_ipaddr = ""
+        env.ConfigVoIP.outsidenumber1 = "0312345678"
+
+        Using form As Settings = Open(Xml(env))
+            Assert.Equal("5080", form.ServerPortTextBox.Text)
+            Assert.Equal("0312345678", form.LineTextBox1.Text)
+            form.ServerIpAddrBox.Text = "10.0.0.1"
+            form.AccountComboBox.SelectedIndex = 1
+            Assert.Equal("0.0.0.0", form.ServerIpAddrBox.Text)
+        End Using
+    End Sub
+
 End Class
