@@ -231,14 +231,14 @@ Partial Public Class Settings
 
             ' This table holds only the "0" default entry, which is the same as the first row of
             ' LineFuncSelectTable.
-            LineFuncDetaultTable = New DataTable
-            LineFuncDetaultTable.Columns.Add("VALUE", GetType(String))
-            LineFuncDetaultTable.Columns.Add("ITEM", GetType(String))
-            r = LineFuncDetaultTable.NewRow
+            LineFuncDefaultTable = New DataTable
+            LineFuncDefaultTable.Columns.Add("VALUE", GetType(String))
+            LineFuncDefaultTable.Columns.Add("ITEM", GetType(String))
+            r = LineFuncDefaultTable.NewRow
             r("VALUE") = "0"
             r("ITEM") = My.Resources.ID_LINE_FUNC_DEFAULT
-            LineFuncDetaultTable.Rows.Add(r)
-            LineFuncDetaultTable.AcceptChanges()
+            LineFuncDefaultTable.Rows.Add(r)
+            LineFuncDefaultTable.AcceptChanges()
 
             LineFuncSelectTable = New DataTable
             LineFuncSelectTable.Columns.Add("VALUE", GetType(String))

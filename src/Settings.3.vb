@@ -172,18 +172,18 @@ Partial Public Class Settings
             End If
 
             If OutputComboBox.SelectedIndex = -1 Then
-                Dim snpkrec() As DataRow = SpeakerTable.Select()
+                Dim spkrec() As DataRow = SpeakerTable.Select()
                 Dim IdxLen As Integer
                 Dim TValue As String
                 Dim TDevName As String
 
                 ' This is the same prefix fallback, against SpeakerTable for the output device.
                 ' The same row-order, last-match, empty and one-character rules apply.
-                For i As Integer = 0 To snpkrec.GetUpperBound(0)
+                For i As Integer = 0 To spkrec.GetUpperBound(0)
                     ' If sounddevice_out is Nothing, Length throws here. The Catch then ends the
                     ' load.
                     IdxLen = Util.Env.ConfigVoIP.sounddevice_out.Length
-                    TValue = snpkrec(i).Item("VALUE").ToString
+                    TValue = spkrec(i).Item("VALUE").ToString
                     If (TValue.Length < IdxLen) Then
                         IdxLen = TValue.Length
                     End If
@@ -733,9 +733,9 @@ Partial Public Class Settings
             End If
 
             If Util.Env.ConfigVoIP.linepanel_dispcalled = "1" Then
-                CalledDialPanelDisplayRadioOnButton.Checked = True
+                CalledDialPanelDisplayOnRadioButton.Checked = True
             Else
-                CalledDialPanelDisplayRadioOffRadioButton.Checked = True
+                CalledDialPanelDisplayOffRadioButton.Checked = True
             End If
 
         Catch ex As Exception
@@ -1116,7 +1116,7 @@ Partial Public Class Settings
         Util.Env.ConfigVoIP.linefunc60 = CheckLineButtonValue(SelectedOr(LineFuncComboBox60, Util.Env.ConfigVoIP.linefunc60))
 
         Util.Env.ConfigVoIP.linepanel_dispinit = IIf(LastDialPanelDisplaySaveOnRadioButton.Checked, "1", "0")
-        Util.Env.ConfigVoIP.linepanel_dispcalled = IIf(CalledDialPanelDisplayRadioOnButton.Checked, "1", "0")
+        Util.Env.ConfigVoIP.linepanel_dispcalled = IIf(CalledDialPanelDisplayOnRadioButton.Checked, "1", "0")
     End Sub
 
     ''' <summary>

@@ -607,7 +607,7 @@ Partial Public Class Settings
             CheckField(Regex.IsMatch(RegisterExpiresTextBox.Text, MatchNumeric), My.Resources.ID_REGISTEREXPIRES_1, RegisterExpiresTextBox) AndAlso
             CheckField(InRange(RegisterExpiresTextBox.Text, 60, 3600), My.Resources.ID_REGISTEREXPIRES_2, RegisterExpiresTextBox) AndAlso
             CheckField(Regex.IsMatch(ParkedCallsTextBox.Text, MatchNumericAsterisk), My.Resources.ID_PARKCALLNUM, ParkedCallsTextBox) AndAlso
-            CheckField(Regex.IsMatch(VoiceMailTextBox.Text, MatchNumericAsterisk), My.Resources.ID_VICEMAILNUM, VoiceMailTextBox) AndAlso
+            CheckField(Regex.IsMatch(VoiceMailTextBox.Text, MatchNumericAsterisk), My.Resources.ID_VOICEMAILNUM, VoiceMailTextBox) AndAlso
             CheckField(Not IPAddressManualRadioButton.Checked OrElse Regex.IsMatch(ServerIpAddrBox.Text, MatchIPv4), My.Resources.ID_SERVERIPADD, ServerIpAddrBox) AndAlso
             CheckField(Not DomainManualRadioButton.Checked OrElse DomainBox.Text.Trim() <> "", My.Resources.ID_SERVERDOMAIN, DomainBox) AndAlso
             CheckField(Regex.IsMatch(ServerPortTextBox.Text, MatchNumeric), My.Resources.ID_SERVERSIP_1, ServerPortTextBox) AndAlso

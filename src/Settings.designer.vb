@@ -44,7 +44,7 @@ Partial Class Settings
         Me.AudioDeviceGroup = New System.Windows.Forms.GroupBox()
         Me.InputComboBox = New System.Windows.Forms.ComboBox()
         Me.OutputComboBox = New System.Windows.Forms.ComboBox()
-        Me.AudioImputLabel = New System.Windows.Forms.Label()
+        Me.AudioInputLabel = New System.Windows.Forms.Label()
         Me.AudioOutputLabel = New System.Windows.Forms.Label()
         Me.CallerRingPriorityGroup = New System.Windows.Forms.GroupBox()
         Me.CallerRingInRadioButton = New System.Windows.Forms.RadioButton()
@@ -364,8 +364,8 @@ Partial Class Settings
         Me.LastDialPanelDisplaySaveOffRadioButton = New System.Windows.Forms.RadioButton()
         Me.LastDialPanelDisplaySaveOnRadioButton = New System.Windows.Forms.RadioButton()
         Me.CalledDialPanelDisplayGroupBox = New System.Windows.Forms.GroupBox()
-        Me.CalledDialPanelDisplayRadioOffRadioButton = New System.Windows.Forms.RadioButton()
-        Me.CalledDialPanelDisplayRadioOnButton = New System.Windows.Forms.RadioButton()
+        Me.CalledDialPanelDisplayOffRadioButton = New System.Windows.Forms.RadioButton()
+        Me.CalledDialPanelDisplayOnRadioButton = New System.Windows.Forms.RadioButton()
         Me.AccountTab = New System.Windows.Forms.TabPage()
         Me.CloudTab = New System.Windows.Forms.GroupBox()
         Me.CloudPasswordTextBox = New System.Windows.Forms.TextBox()
@@ -379,7 +379,7 @@ Partial Class Settings
         Me.CTILabel2 = New System.Windows.Forms.Label()
         Me.CTILabel1 = New System.Windows.Forms.Label()
         Me.URLLabel = New System.Windows.Forms.Label()
-        Me.CtiTiminigGroupBox = New System.Windows.Forms.GroupBox()
+        Me.CtiTimingGroupBox = New System.Windows.Forms.GroupBox()
         Me.CTI_IncomRadioButton = New System.Windows.Forms.RadioButton()
         Me.CTI_ConRadioButton = New System.Windows.Forms.RadioButton()
         Me.CTIOffRadioButton = New System.Windows.Forms.RadioButton()
@@ -463,7 +463,7 @@ Partial Class Settings
         Me.AccountTab.SuspendLayout()
         Me.CloudTab.SuspendLayout()
         Me.CTITab.SuspendLayout()
-        Me.CtiTiminigGroupBox.SuspendLayout()
+        Me.CtiTimingGroupBox.SuspendLayout()
         Me.PopupGroup.SuspendLayout()
         Me.PopUpSettingsGroupBox.SuspendLayout()
         Me.LocalPortGroup.SuspendLayout()
@@ -733,7 +733,7 @@ Partial Class Settings
         '
         Me.AudioDeviceGroup.Controls.Add(Me.InputComboBox)
         Me.AudioDeviceGroup.Controls.Add(Me.OutputComboBox)
-        Me.AudioDeviceGroup.Controls.Add(Me.AudioImputLabel)
+        Me.AudioDeviceGroup.Controls.Add(Me.AudioInputLabel)
         Me.AudioDeviceGroup.Controls.Add(Me.AudioOutputLabel)
         resources.ApplyResources(Me.AudioDeviceGroup, "AudioDeviceGroup")
         Me.AudioDeviceGroup.Name = "AudioDeviceGroup"
@@ -751,10 +751,10 @@ Partial Class Settings
         resources.ApplyResources(Me.OutputComboBox, "OutputComboBox")
         Me.OutputComboBox.Name = "OutputComboBox"
         '
-        'AudioImputLabel
+        'AudioInputLabel
         '
-        resources.ApplyResources(Me.AudioImputLabel, "AudioImputLabel")
-        Me.AudioImputLabel.Name = "AudioImputLabel"
+        resources.ApplyResources(Me.AudioInputLabel, "AudioInputLabel")
+        Me.AudioInputLabel.Name = "AudioInputLabel"
         '
         'AudioOutputLabel
         '
@@ -2861,25 +2861,25 @@ Partial Class Settings
         '
         'CalledDialPanelDisplayGroupBox
         '
-        Me.CalledDialPanelDisplayGroupBox.Controls.Add(Me.CalledDialPanelDisplayRadioOffRadioButton)
-        Me.CalledDialPanelDisplayGroupBox.Controls.Add(Me.CalledDialPanelDisplayRadioOnButton)
+        Me.CalledDialPanelDisplayGroupBox.Controls.Add(Me.CalledDialPanelDisplayOffRadioButton)
+        Me.CalledDialPanelDisplayGroupBox.Controls.Add(Me.CalledDialPanelDisplayOnRadioButton)
         resources.ApplyResources(Me.CalledDialPanelDisplayGroupBox, "CalledDialPanelDisplayGroupBox")
         Me.CalledDialPanelDisplayGroupBox.Name = "CalledDialPanelDisplayGroupBox"
         Me.CalledDialPanelDisplayGroupBox.TabStop = False
         '
-        'CalledDialPanelDisplayRadioOffRadioButton
+        'CalledDialPanelDisplayOffRadioButton
         '
-        resources.ApplyResources(Me.CalledDialPanelDisplayRadioOffRadioButton, "CalledDialPanelDisplayRadioOffRadioButton")
-        Me.CalledDialPanelDisplayRadioOffRadioButton.Name = "CalledDialPanelDisplayRadioOffRadioButton"
-        Me.CalledDialPanelDisplayRadioOffRadioButton.TabStop = True
-        Me.CalledDialPanelDisplayRadioOffRadioButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.CalledDialPanelDisplayOffRadioButton, "CalledDialPanelDisplayOffRadioButton")
+        Me.CalledDialPanelDisplayOffRadioButton.Name = "CalledDialPanelDisplayOffRadioButton"
+        Me.CalledDialPanelDisplayOffRadioButton.TabStop = True
+        Me.CalledDialPanelDisplayOffRadioButton.UseVisualStyleBackColor = True
         '
-        'CalledDialPanelDisplayRadioOnButton
+        'CalledDialPanelDisplayOnRadioButton
         '
-        resources.ApplyResources(Me.CalledDialPanelDisplayRadioOnButton, "CalledDialPanelDisplayRadioOnButton")
-        Me.CalledDialPanelDisplayRadioOnButton.Name = "CalledDialPanelDisplayRadioOnButton"
-        Me.CalledDialPanelDisplayRadioOnButton.TabStop = True
-        Me.CalledDialPanelDisplayRadioOnButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.CalledDialPanelDisplayOnRadioButton, "CalledDialPanelDisplayOnRadioButton")
+        Me.CalledDialPanelDisplayOnRadioButton.Name = "CalledDialPanelDisplayOnRadioButton"
+        Me.CalledDialPanelDisplayOnRadioButton.TabStop = True
+        Me.CalledDialPanelDisplayOnRadioButton.UseVisualStyleBackColor = True
         '
         'AccountTab
         '
@@ -2941,7 +2941,7 @@ Partial Class Settings
         Me.CTITab.Controls.Add(Me.CTILabel2)
         Me.CTITab.Controls.Add(Me.CTILabel1)
         Me.CTITab.Controls.Add(Me.URLLabel)
-        Me.CTITab.Controls.Add(Me.CtiTiminigGroupBox)
+        Me.CTITab.Controls.Add(Me.CtiTimingGroupBox)
         Me.CTITab.Controls.Add(Me.CTIOffRadioButton)
         Me.CTITab.Controls.Add(Me.CTIOnRadioButton)
         Me.CTITab.Controls.Add(Me.URLTextBox)
@@ -2969,13 +2969,13 @@ Partial Class Settings
         resources.ApplyResources(Me.URLLabel, "URLLabel")
         Me.URLLabel.Name = "URLLabel"
         '
-        'CtiTiminigGroupBox
+        'CtiTimingGroupBox
         '
-        Me.CtiTiminigGroupBox.Controls.Add(Me.CTI_IncomRadioButton)
-        Me.CtiTiminigGroupBox.Controls.Add(Me.CTI_ConRadioButton)
-        resources.ApplyResources(Me.CtiTiminigGroupBox, "CtiTiminigGroupBox")
-        Me.CtiTiminigGroupBox.Name = "CtiTiminigGroupBox"
-        Me.CtiTiminigGroupBox.TabStop = False
+        Me.CtiTimingGroupBox.Controls.Add(Me.CTI_IncomRadioButton)
+        Me.CtiTimingGroupBox.Controls.Add(Me.CTI_ConRadioButton)
+        resources.ApplyResources(Me.CtiTimingGroupBox, "CtiTimingGroupBox")
+        Me.CtiTimingGroupBox.Name = "CtiTimingGroupBox"
+        Me.CtiTimingGroupBox.TabStop = False
         '
         'CTI_IncomRadioButton
         '
@@ -3382,8 +3382,8 @@ Partial Class Settings
         Me.CloudTab.PerformLayout()
         Me.CTITab.ResumeLayout(False)
         Me.CTITab.PerformLayout()
-        Me.CtiTiminigGroupBox.ResumeLayout(False)
-        Me.CtiTiminigGroupBox.PerformLayout()
+        Me.CtiTimingGroupBox.ResumeLayout(False)
+        Me.CtiTimingGroupBox.PerformLayout()
         Me.PopupGroup.ResumeLayout(False)
         Me.PopupGroup.PerformLayout()
         Me.PopUpSettingsGroupBox.ResumeLayout(False)

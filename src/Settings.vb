@@ -45,7 +45,7 @@ Partial Public Class Settings
     Friend WithEvents AudioDeviceGroup As GroupBox
     Friend WithEvents InputComboBox As ComboBox
     Friend WithEvents OutputComboBox As ComboBox
-    Friend WithEvents AudioImputLabel As Label
+    Friend WithEvents AudioInputLabel As Label
     Friend WithEvents AudioOutputLabel As Label
     Friend WithEvents CallerRingPriorityGroup As GroupBox
     Friend WithEvents CallerRingInRadioButton As RadioButton
@@ -81,8 +81,8 @@ Partial Public Class Settings
     Friend WithEvents RingtoneUsbComboBox As ComboBox
     Friend WithEvents Label2 As Label
     Friend WithEvents CalledDialPanelDisplayGroupBox As GroupBox
-    Friend WithEvents CalledDialPanelDisplayRadioOffRadioButton As RadioButton
-    Friend WithEvents CalledDialPanelDisplayRadioOnButton As RadioButton
+    Friend WithEvents CalledDialPanelDisplayOffRadioButton As RadioButton
+    Friend WithEvents CalledDialPanelDisplayOnRadioButton As RadioButton
     Friend WithEvents LastDialPanelDisplaySaveGroupBox As GroupBox
     Friend WithEvents LastDialPanelDisplaySaveOffRadioButton As RadioButton
     Friend WithEvents LastDialPanelDisplaySaveOnRadioButton As RadioButton
@@ -250,7 +250,7 @@ Partial Public Class Settings
     ''' does not reach it. The same holds for CloudTab.
     ''' </summary>
     Friend WithEvents CTITab As GroupBox
-    Friend WithEvents CtiTiminigGroupBox As GroupBox
+    Friend WithEvents CtiTimingGroupBox As GroupBox
     Friend WithEvents CTI_IncomRadioButton As RadioButton
     Friend WithEvents CTI_ConRadioButton As RadioButton
     Friend WithEvents CTIOffRadioButton As RadioButton
@@ -531,7 +531,7 @@ Partial Public Class Settings
     Dim SavedAccountComboBoxIndex As Integer
     Dim SavedRingtoneComboBoxIndex As Integer
 
-    Dim LineFuncDetaultTable As DataTable
+    Dim LineFuncDefaultTable As DataTable
     Dim LineFuncSelectTable As DataTable
 
     ''' <summary>

@@ -37,7 +37,7 @@ Public Class OkCancelTests
             again.Show()
             Assert.Equal("RINGER_4", again.LineRingComboBox3.SelectedValue)
             Assert.Equal("carol", again.UserNameTextBox.Text)
-            Assert.True(again.CalledDialPanelDisplayRadioOnButton.Checked)
+            Assert.True(again.CalledDialPanelDisplayOnRadioButton.Checked)
         End Using
     End Sub
 
@@ -75,7 +75,7 @@ Public Class OkCancelTests
     <InlineData("ServerIpAddrBox", "10.0.0.1", "ID_RESTART_MSG")>
     <InlineData("LineTextBox7", "*2191a", "ID_LINENUM_1,7,ID_LINENUM_2")>
     <InlineData("LineTextBox7", "*2191301", "ID_RESTART_MSG")>
-    <InlineData("VoiceMailTextBox", "9#2", "ID_VICEMAILNUM")>
+    <InlineData("VoiceMailTextBox", "9#2", "ID_VOICEMAILNUM")>
     <InlineData("TennantCodeTextBox", "ab_1", "ID_TENNANTCODE")>
     <InlineData("RegisterExpiresTextBox", "59", "ID_REGISTEREXPIRES_2")>
     <InlineData("RTPPortTextBox2", "50000", "ID_CLIENTRTP_4")>

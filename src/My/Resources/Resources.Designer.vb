@@ -388,9 +388,9 @@ Namespace My.Resources
             End Get
         End Property
         
-        Public ReadOnly Property ID_VICEMAILNUM() As String
+        Public ReadOnly Property ID_VOICEMAILNUM() As String
             Get
-                Return ResourceManager.GetString("ID_VICEMAILNUM", resourceCulture)
+                Return ResourceManager.GetString("ID_VOICEMAILNUM", resourceCulture)
             End Get
         End Property
         
