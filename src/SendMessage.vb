@@ -3,11 +3,11 @@ Module SendMessage
     Public Const WM_USER As Integer = &H400
     Public Const WM_APP As Integer = &H8000
     ''' <summary>
-    ''' Private messages start at WM_APP; WM_RESTART is WM_APP + &amp;H190 and WM_SETUPEND the next
-    ''' value, and the receiver must use the same numbers.
+    ''' Private messages start at WM_APP; WM_RESTART is &amp;H8190 and WM_SETUPEND &amp;H8191, and
+    ''' the receiver must use the same numbers.
     ''' </summary>
-    Public Const WM_RESTART As Integer = &H8190
-    Public Const WM_SETUPEND As Integer = &H8191
+    Public Const WM_RESTART As Integer = WM_APP + &H190
+    Public Const WM_SETUPEND As Integer = WM_RESTART + 1
 
     Public Declare Function FindWindow Lib "user32.dll" Alias "FindWindowA" _
         (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpClassName As String, ByVal lpWindowName As String) As Integer

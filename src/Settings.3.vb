@@ -219,38 +219,38 @@ Partial Public Class Settings
             ' This is captured after the fallback, so it holds a real item index rather than -1.
             SavedRingtoneComboBoxIndex = RingtoneUsbComboBox.SelectedIndex
 
-            ' Matching positions in RingtoneTable go to slot 0 of UsbIndexSelected. If several
-            ' rows match, the last one wins. If none match, the slot keeps whatever it held before
-            ' this call.
+            ' Matching positions in RingtoneTable go to slot USB_OLD of UsbIndexSelected. If
+            ' several rows match, the last one wins. If none match, the slot keeps whatever it held
+            ' before this call.
             Dim rintrec() As DataRow = RingtoneTable.Select()
             For i As Integer = 0 To rintrec.GetUpperBound(0)
                 ' Item returns an Object, so this comparison with a String is late-bound and
                 ' relies on Option Strict Off.
                 If rintrec(i).Item("VALUE") = Util.Env.ConfigVoIP.extensioncall Then
-                    UsbIndexSelected(0).Internal = i
+                    UsbIndexSelected(USB_OLD).Internal = i
                 End If
                 If rintrec(i).Item("VALUE") = Util.Env.ConfigVoIP.outsidecall Then
-                    UsbIndexSelected(0).External = i
+                    UsbIndexSelected(USB_OLD).External = i
                 End If
             Next
 
             ' This is the same search against RingLevelTable, using the _new values, and it fills
-            ' slot 1.
+            ' slot USB_NEW.
             Dim rinlrec() As DataRow = RingLevelTable.Select()
             For i As Integer = 0 To rinlrec.GetUpperBound(0)
                 If rinlrec(i).Item("VALUE") = Util.Env.ConfigVoIP.extensioncall_new Then
-                    UsbIndexSelected(1).Internal = i
+                    UsbIndexSelected(USB_NEW).Internal = i
                 End If
                 If rinlrec(i).Item("VALUE") = Util.Env.ConfigVoIP.outsidecall_new Then
-                    UsbIndexSelected(1).External = i
+                    UsbIndexSelected(USB_NEW).External = i
                 End If
             Next
 
             ' RingtoneUsbComboBox.SelectedIndex is at least 0 here because of the fallback above.
-            ' It picks the slot: 0 holds RingtoneTable positions and 1 holds RingLevelTable
-            ' positions. Only those two slots are filled in this method. The stored row position
-            ' becomes the combo index directly, so the internal and external combos must list that
-            ' table's rows in Select() order. Their change handlers are detached, so these
+            ' It picks the slot: USB_OLD holds RingtoneTable positions and USB_NEW holds
+            ' RingLevelTable positions. Only those two slots are filled in this method. The stored
+            ' row position becomes the combo index directly, so the internal and external combos
+            ' must list that table's rows in Select() order. Their change handlers are detached, so these
             ' assignments run none of their logic.
             InternalRingtoneComboBox.SelectedIndex = UsbIndexSelected(RingtoneUsbComboBox.SelectedIndex).Internal
             ExternalRingtoneComboBox.SelectedIndex = UsbIndexSelected(RingtoneUsbComboBox.SelectedIndex).External

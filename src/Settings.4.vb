@@ -42,7 +42,7 @@ Partial Public Class Settings
         Public wMid As Short
         Public wPid As Short
         Public vDriverVersion As Integer
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=32)> Public szPname As String
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=MAXPNAMELEN)> Public szPname As String
         Public dwFormats As Integer
         Public wChannels As Short
         Public wReserved1 As Short
@@ -52,7 +52,7 @@ Partial Public Class Settings
         Public wMid As Short
         Public wPid As Short
         Public vDriverVersion As Integer
-        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=32)> Public szPname As String
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=MAXPNAMELEN)> Public szPname As String
         Public dwFormats As Integer
         Public wChannels As Short
         Public wReserved1 As Short
@@ -60,9 +60,9 @@ Partial Public Class Settings
     End Structure
 
     ''' <summary>
-    ''' Rebinds both ringtone lists for device type 0 (ringtone table) or 1 (ring level table),
-    ''' then restores that device's saved selections. Any other type rebinds nothing but still
-    ''' restores. UsbIndexSelected must hold at least two entries. Any exception is swallowed.
+    ''' Rebinds both ringtone lists for device type USB_OLD (ringtone table) or USB_NEW (ring level
+    ''' table), then restores that device's saved selections. Any other type rebinds nothing but
+    ''' still restores. UsbIndexSelected must hold at least two entries. Any exception is swallowed.
     ''' </summary>
     Private Sub SetRingtoneListType(ByVal type As Integer)
         Try
@@ -70,21 +70,21 @@ Partial Public Class Settings
             ' their SelectedIndexChanged handlers. Those handlers overwrite UsbIndexSelected
             ' for the current device. IndexSelected is a structure, so this copy keeps its own
             ' values.
-            Dim CurrentSelected(1) As IndexSelected
-            For index As Integer = 0 To 1
+            Dim CurrentSelected(USB_MAX) As IndexSelected
+            For index As Integer = 0 To USB_MAX
                 CurrentSelected(index) = UsbIndexSelected(index)
             Next
 
             Select Case type
-                Case 0
+                Case USB_OLD
                     SetComboBoxTable(True, RingtoneTable, InternalRingtoneComboBox)
                     SetComboBoxTable(True, RingtoneTable, ExternalRingtoneComboBox)
-                Case 1
+                Case USB_NEW
                     SetComboBoxTable(True, RingLevelTable, InternalRingtoneComboBox)
                     SetComboBoxTable(True, RingLevelTable, ExternalRingtoneComboBox)
             End Select
 
-            For index As Integer = 0 To 1
+            For index As Integer = 0 To USB_MAX
                 UsbIndexSelected(index) = CurrentSelected(index)
             Next
 
