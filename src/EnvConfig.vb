@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-
-
 Partial Public Class EnvConfig
 
     ''' <summary>

@@ -63,7 +63,7 @@ Public Class IPAddrBox
             ' An empty value leaves all fields unchanged. "10.0.1" sets Octet1 to Octet3 and keeps
             ' Octet4's old text; parts past the fourth are dropped.
             If Value <> "" Then
-                Dim ChkIP As String() = Value.Split(CChar("."))
+                Dim ChkIP As String() = Value.Split("."c)
                 If ChkIP.Count > 3 Then Octet4.Text = ChkIP(3)
                 If ChkIP.Count > 2 Then Octet3.Text = ChkIP(2)
                 If ChkIP.Count > 1 Then Octet2.Text = ChkIP(1)

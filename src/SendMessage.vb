@@ -31,8 +31,8 @@ Module SendMessage
 
         Dim iHWND As Integer
 
-        ' Msg <> Nothing compares with zero, so message zero is never posted.
-        If Not IsDBNull(lpszWinName) And Msg <> Nothing Then
+        ' Message zero is never posted.
+        If Msg <> 0 Then
             ' Nothing as class name matches by window title only.
             iHWND = FindWindow(Nothing, lpszWinName)
             If iHWND <> 0 Then

@@ -718,8 +718,8 @@ Module Util
 
             ' Values above Int32.MaxValue wrap by subtracting 2^32, so 3232235777 comes back
             ' as -1062731519. LongToIP undoes this.
-            If num > 2147483647 Then
-                Return CInt(num - 4294967295 - 1)
+            If num > Integer.MaxValue Then
+                Return CInt(num - 4294967296)
             Else
                 Return CInt(num)
             End If
@@ -746,9 +746,7 @@ Module Util
             Array.Reverse(bytes)
 
             Dim Addr As Long = BitConverter.ToUInt32(bytes, 0)
-            Dim ipStr As String = New System.Net.IPAddress(Addr).ToString()
-
-            Return ipStr
+            Return New System.Net.IPAddress(Addr).ToString()
         Catch ex As Exception
             ' Input that leaves num negative or above 0xFFFFFFFF makes the IPAddress
             ' constructor throw, and this returns an empty string.
