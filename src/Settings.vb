@@ -90,8 +90,8 @@ Partial Public Class Settings
     Friend WithEvents ServerLabel2 As Label
     Friend WithEvents GroupBox1 As GroupBox
     ''' <summary>
-    ''' ServerIpAddrBox and PopUpIpAddrBox are the address inputs that the dotted-quad check above
-    ''' applies to in form. MatchIPv4 has no way to accept host names.
+    ''' ServerIpAddrBox and PopUpIpAddrBox are the address inputs that the dotted-quad check
+    ''' MatchIPv4 below applies to. MatchIPv4 has no way to accept host names.
     ''' </summary>
     Friend WithEvents ServerIpAddrBox As IPAddrBox
     Friend WithEvents IPAddressManualRadioButton As RadioButton
