@@ -299,18 +299,18 @@ Partial Public Class Settings
             RTPPortTextBox1.Text = Util.Env.ConfigSip.rtpportmin
             RTPPortTextBox2.Text = Util.Env.ConfigSip.rtpportmax
 
-            ' Pop-up on disables the CTI and Cloud tabs and pop-up off enables them. After this
-            ' method, those tabs are editable only while the pop-up option is off.
+            ' Pop-up on disables the CTI and Cloud groups and pop-up off enables them. After this
+            ' method, those groups are editable only while the pop-up option is off.
             If Util.Env.ConfigSip.popup_enable = "1" Then
                 PopUpOnRadioButton.Checked = True
 
-                CTITab.Enabled = False
-                CloudTab.Enabled = False
+                CTIGroupBox.Enabled = False
+                CloudGroupBox.Enabled = False
             Else
                 PopUpOffRadioButton.Checked = True
 
-                CTITab.Enabled = True
-                CloudTab.Enabled = True
+                CTIGroupBox.Enabled = True
+                CloudGroupBox.Enabled = True
             End If
 
             If Util.Env.ConfigSip.cti_enable = "1" Then

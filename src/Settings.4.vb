@@ -531,16 +531,16 @@ Partial Public Class Settings
 
     Private Sub PopUpOnRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles PopUpOnRadioButton.CheckedChanged
         PopUpSettingsGroupBox.Enabled = True
-        CTITab.Enabled = False
+        CTIGroupBox.Enabled = False
         ' Setting this raises CTIOffRadioButton_CheckedChanged, which disables URLTextBox.
         CTIOffRadioButton.Checked = True
-        CloudTab.Enabled = False
+        CloudGroupBox.Enabled = False
     End Sub
 
     Private Sub PopUpOffRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles PopUpOffRadioButton.CheckedChanged
         PopUpSettingsGroupBox.Enabled = False
-        CTITab.Enabled = True
-        CloudTab.Enabled = True
+        CTIGroupBox.Enabled = True
+        CloudGroupBox.Enabled = True
     End Sub
 
     Private Sub CTIOnRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles CTIOnRadioButton.CheckedChanged

@@ -367,14 +367,14 @@ Partial Class Settings
         Me.CalledDialPanelDisplayOffRadioButton = New System.Windows.Forms.RadioButton()
         Me.CalledDialPanelDisplayOnRadioButton = New System.Windows.Forms.RadioButton()
         Me.AccountTab = New System.Windows.Forms.TabPage()
-        Me.CloudTab = New System.Windows.Forms.GroupBox()
+        Me.CloudGroupBox = New System.Windows.Forms.GroupBox()
         Me.CloudPasswordTextBox = New System.Windows.Forms.TextBox()
         Me.CloudPasswordLabel = New System.Windows.Forms.Label()
         Me.CloudUserIdTextBox = New System.Windows.Forms.TextBox()
         Me.CloudUserIdLabel = New System.Windows.Forms.Label()
         Me.CustomerIdTextBox = New System.Windows.Forms.TextBox()
         Me.CustomerIdLabel = New System.Windows.Forms.Label()
-        Me.CTITab = New System.Windows.Forms.GroupBox()
+        Me.CTIGroupBox = New System.Windows.Forms.GroupBox()
         Me.CTILabel3 = New System.Windows.Forms.Label()
         Me.CTILabel2 = New System.Windows.Forms.Label()
         Me.CTILabel1 = New System.Windows.Forms.Label()
@@ -461,8 +461,8 @@ Partial Class Settings
         Me.LastDialPanelDisplaySaveGroupBox.SuspendLayout()
         Me.CalledDialPanelDisplayGroupBox.SuspendLayout()
         Me.AccountTab.SuspendLayout()
-        Me.CloudTab.SuspendLayout()
-        Me.CTITab.SuspendLayout()
+        Me.CloudGroupBox.SuspendLayout()
+        Me.CTIGroupBox.SuspendLayout()
         Me.CtiTimingGroupBox.SuspendLayout()
         Me.PopupGroup.SuspendLayout()
         Me.PopUpSettingsGroupBox.SuspendLayout()
@@ -2884,8 +2884,8 @@ Partial Class Settings
         'AccountTab
         '
         Me.AccountTab.BackColor = System.Drawing.Color.Transparent
-        Me.AccountTab.Controls.Add(Me.CloudTab)
-        Me.AccountTab.Controls.Add(Me.CTITab)
+        Me.AccountTab.Controls.Add(Me.CloudGroupBox)
+        Me.AccountTab.Controls.Add(Me.CTIGroupBox)
         Me.AccountTab.Controls.Add(Me.PopupGroup)
         Me.AccountTab.Controls.Add(Me.LocalPortGroup)
         Me.AccountTab.Controls.Add(Me.AccountGroup)
@@ -2893,17 +2893,17 @@ Partial Class Settings
         Me.AccountTab.Name = "AccountTab"
         Me.AccountTab.UseVisualStyleBackColor = True
         '
-        'CloudTab
+        'CloudGroupBox
         '
-        Me.CloudTab.Controls.Add(Me.CloudPasswordTextBox)
-        Me.CloudTab.Controls.Add(Me.CloudPasswordLabel)
-        Me.CloudTab.Controls.Add(Me.CloudUserIdTextBox)
-        Me.CloudTab.Controls.Add(Me.CloudUserIdLabel)
-        Me.CloudTab.Controls.Add(Me.CustomerIdTextBox)
-        Me.CloudTab.Controls.Add(Me.CustomerIdLabel)
-        resources.ApplyResources(Me.CloudTab, "CloudTab")
-        Me.CloudTab.Name = "CloudTab"
-        Me.CloudTab.TabStop = False
+        Me.CloudGroupBox.Controls.Add(Me.CloudPasswordTextBox)
+        Me.CloudGroupBox.Controls.Add(Me.CloudPasswordLabel)
+        Me.CloudGroupBox.Controls.Add(Me.CloudUserIdTextBox)
+        Me.CloudGroupBox.Controls.Add(Me.CloudUserIdLabel)
+        Me.CloudGroupBox.Controls.Add(Me.CustomerIdTextBox)
+        Me.CloudGroupBox.Controls.Add(Me.CustomerIdLabel)
+        resources.ApplyResources(Me.CloudGroupBox, "CloudGroupBox")
+        Me.CloudGroupBox.Name = "CloudGroupBox"
+        Me.CloudGroupBox.TabStop = False
         '
         'CloudPasswordTextBox
         '
@@ -2935,19 +2935,19 @@ Partial Class Settings
         resources.ApplyResources(Me.CustomerIdLabel, "CustomerIdLabel")
         Me.CustomerIdLabel.Name = "CustomerIdLabel"
         '
-        'CTITab
+        'CTIGroupBox
         '
-        Me.CTITab.Controls.Add(Me.CTILabel3)
-        Me.CTITab.Controls.Add(Me.CTILabel2)
-        Me.CTITab.Controls.Add(Me.CTILabel1)
-        Me.CTITab.Controls.Add(Me.URLLabel)
-        Me.CTITab.Controls.Add(Me.CtiTimingGroupBox)
-        Me.CTITab.Controls.Add(Me.CTIOffRadioButton)
-        Me.CTITab.Controls.Add(Me.CTIOnRadioButton)
-        Me.CTITab.Controls.Add(Me.URLTextBox)
-        resources.ApplyResources(Me.CTITab, "CTITab")
-        Me.CTITab.Name = "CTITab"
-        Me.CTITab.TabStop = False
+        Me.CTIGroupBox.Controls.Add(Me.CTILabel3)
+        Me.CTIGroupBox.Controls.Add(Me.CTILabel2)
+        Me.CTIGroupBox.Controls.Add(Me.CTILabel1)
+        Me.CTIGroupBox.Controls.Add(Me.URLLabel)
+        Me.CTIGroupBox.Controls.Add(Me.CtiTimingGroupBox)
+        Me.CTIGroupBox.Controls.Add(Me.CTIOffRadioButton)
+        Me.CTIGroupBox.Controls.Add(Me.CTIOnRadioButton)
+        Me.CTIGroupBox.Controls.Add(Me.URLTextBox)
+        resources.ApplyResources(Me.CTIGroupBox, "CTIGroupBox")
+        Me.CTIGroupBox.Name = "CTIGroupBox"
+        Me.CTIGroupBox.TabStop = False
         '
         'CTILabel3
         '
@@ -3378,10 +3378,10 @@ Partial Class Settings
         Me.CalledDialPanelDisplayGroupBox.ResumeLayout(False)
         Me.CalledDialPanelDisplayGroupBox.PerformLayout()
         Me.AccountTab.ResumeLayout(False)
-        Me.CloudTab.ResumeLayout(False)
-        Me.CloudTab.PerformLayout()
-        Me.CTITab.ResumeLayout(False)
-        Me.CTITab.PerformLayout()
+        Me.CloudGroupBox.ResumeLayout(False)
+        Me.CloudGroupBox.PerformLayout()
+        Me.CTIGroupBox.ResumeLayout(False)
+        Me.CTIGroupBox.PerformLayout()
         Me.CtiTimingGroupBox.ResumeLayout(False)
         Me.CtiTimingGroupBox.PerformLayout()
         Me.PopupGroup.ResumeLayout(False)

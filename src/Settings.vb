@@ -245,11 +245,7 @@ Partial Public Class Settings
     Friend WithEvents ClientLabel8 As Label
     Friend WithEvents DomainManualRadioButton As RadioButton
     Friend WithEvents DomainBox As TextBox
-    ''' <summary>
-    ''' Declared as a GroupBox rather than a TabPage, so a walk over SettingsTabControl.TabPages
-    ''' does not reach it. The same holds for CloudTab.
-    ''' </summary>
-    Friend WithEvents CTITab As GroupBox
+    Friend WithEvents CTIGroupBox As GroupBox
     Friend WithEvents CtiTimingGroupBox As GroupBox
     Friend WithEvents CTI_IncomRadioButton As RadioButton
     Friend WithEvents CTI_ConRadioButton As RadioButton
@@ -260,7 +256,7 @@ Partial Public Class Settings
     Friend WithEvents URLLabel As Label
     Friend WithEvents CTILabel3 As Label
     Friend WithEvents CTILabel2 As Label
-    Friend WithEvents CloudTab As GroupBox
+    Friend WithEvents CloudGroupBox As GroupBox
     Friend WithEvents CloudPasswordTextBox As TextBox
     Friend WithEvents CloudPasswordLabel As Label
     Friend WithEvents CloudUserIdTextBox As TextBox

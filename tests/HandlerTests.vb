@@ -13,9 +13,9 @@ Public Class HandlerTests
             form.CTIOnRadioButton.Checked = True
             Assert.True(form.URLTextBox.Enabled)
             form.PopUpOnRadioButton.Checked = True
-            Assert.Equal({True, False, False, True}, {form.PopUpSettingsGroupBox.Enabled, form.CTITab.Enabled, form.CloudTab.Enabled, form.CTIOffRadioButton.Checked})
+            Assert.Equal({True, False, False, True}, {form.PopUpSettingsGroupBox.Enabled, form.CTIGroupBox.Enabled, form.CloudGroupBox.Enabled, form.CTIOffRadioButton.Checked})
             form.PopUpOffRadioButton.Checked = True
-            Assert.Equal({False, True, True, False}, {form.PopUpSettingsGroupBox.Enabled, form.CTITab.Enabled, form.CloudTab.Enabled, form.URLTextBox.Enabled})
+            Assert.Equal({False, True, True, False}, {form.PopUpSettingsGroupBox.Enabled, form.CTIGroupBox.Enabled, form.CloudGroupBox.Enabled, form.URLTextBox.Enabled})
             form.CTIOnRadioButton.Checked = True
             Assert.True(form.URLTextBox.Enabled)
             form.CTIOffRadioButton.Checked = True
